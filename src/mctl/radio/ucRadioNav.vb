@@ -55,8 +55,8 @@ Public Class ucRadioNav
                 e.cancel = True
 
                 Dim frmMain As belralia.ui.mctl.main.frmMain = Application.OpenForms("frmMain")
-                frmMain.ucContent.ucWeb.wbbHome.Navigate2(e.uRL, , , , "Referer: " & strReferrer & vbCrLf)
                 frmMain.ucContent.tbsContent.SelectedTab = frmMain.ucContent.tbsWeb
+                frmMain.ucContent.ucWeb.wbbHome.Navigate2(e.uRL, , , , "Referer: " & strReferrer & vbCrLf)
 
             ElseIf value.IndexOf("portal.example") = -1 Then
 

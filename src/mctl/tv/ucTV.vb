@@ -62,8 +62,8 @@ Public Class ucTV
 
             If sURL.IndexOf("googlesyndication.com/pagead/iclk") > -1 Or sURL.IndexOf("click.adbrite.com/mb/click.php") > -1 Then
                 e.Cancel = True
-                frmMain.ucContent.ucWeb.wbbHome.Navigate2(sURL, Nothing, Nothing, Nothing, "Referer: " & sReferer & vbCrLf)
                 frmMain.ucContent.tbsContent.SelectedTab = frmMain.ucContent.tbsWeb
+                frmMain.ucContent.ucWeb.wbbHome.Navigate2(sURL, Nothing, Nothing, Nothing, "Referer: " & sReferer & vbCrLf)
 
             End If
 

@@ -62,8 +62,8 @@ Public Class ucTVNav
                 ' Open full URI in the web tab
                 mainForm = Application.OpenForms("frmMain")
                 ' Referer carries the channel page URL; header lines must end in CRLF.
-                mainForm.ucContent.ucWeb.wbbHome.Navigate2(e.uRL, Nothing, Nothing, Nothing, "Referer: " & refUrl & vbCrLf)
                 mainForm.ucContent.tbsContent.SelectedTab = mainForm.ucContent.tbsWeb
+                mainForm.ucContent.ucWeb.wbbHome.Navigate2(e.uRL, Nothing, Nothing, Nothing, "Referer: " & refUrl & vbCrLf)
             ElseIf cleanUrl.IndexOf("channelhost.example") = -1 Then
                 Dim mainForm As belralia.ui.mctl.main.frmMain
                 Dim startPos As Integer

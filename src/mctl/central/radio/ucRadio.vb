@@ -39,11 +39,10 @@ Public Class ucRadio
                 ' cancelled with nowhere to go.
                 Dim frm As belralia.ui.mctl.main.frmMain = DirectCast(Application.OpenForms("frmMain"), belralia.ui.mctl.main.frmMain)
 
+                frm.ucContent.tbsContent.SelectedTab = frm.ucContent.tbsWeb
                 ' The panel's current page goes along as Referer; each header line must end with
                 ' CRLF.
                 frm.ucContent.ucWeb.wbbHome.Navigate2(surl, Nothing, Nothing, Nothing, "Referer: " & lcurrenturl & vbCrLf)
-
-                frm.ucContent.tbsContent.SelectedTab = frm.ucContent.tbsWeb
             End If
         Catch ex As Exception
         End Try
