@@ -18,4 +18,22 @@ Module Ui
         Application.DoEvents()
         Return main
     End Function
+
+    ''' <summary>Raises a control's event as the control itself does, through its On... method.</summary>
+    Sub Raise(ByVal target As Object, ByVal onMethod As String, ByVal args As EventArgs)
+        Dim method As MethodInfo = target.GetType().GetMethod(onMethod, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public, Nothing, {args.GetType()}, Nothing)
+        method.Invoke(target, {args})
+    End Sub
+
+    ''' <summary>
+    ''' A link clicked on a page of Mono's WebBrowser, which has no engine here: the page counts as
+    ''' loaded at pageAddress (what the engine records when a page commits), then Navigating is
+    ''' raised for the link. Returns whether the navigation was cancelled.
+    ''' </summary>
+    Function ClickLink(ByVal browser As WebBrowser, ByVal pageAddress As String, ByVal link As String) As Boolean
+        GetType(WebBrowser).GetField("url", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(browser, pageAddress)
+        Dim e As New WebBrowserNavigatingEventArgs(New Uri(link), "")
+        Raise(browser, "OnNavigating", e)
+        Return e.Cancel
+    End Function
 End Module
