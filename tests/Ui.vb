@@ -1,3 +1,4 @@
+Imports System.Linq
 Imports System.Reflection
 Imports Microsoft.Win32
 Imports belralia.ui.mctl.main
@@ -23,6 +24,21 @@ Module Ui
     Sub Raise(ByVal target As Object, ByVal onMethod As String, ByVal args As EventArgs)
         Dim method As MethodInfo = target.GetType().GetMethod(onMethod, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public, Nothing, {args.GetType()}, Nothing)
         method.Invoke(target, {args})
+    End Sub
+
+    ''' <summary>
+    ''' Acts on the open form of type T once it shows, from inside the modal loop that shows it.
+    ''' </summary>
+    Sub WhenShown(Of T As Form)(ByVal act As Action(Of T))
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   Dim form As T = Application.OpenForms.OfType(Of T)().FirstOrDefault()
+                                   If form IsNot Nothing AndAlso form.Visible Then
+                                       timer.Dispose()
+                                       act(form)
+                                   End If
+                               End Sub
+        timer.Start()
     End Sub
 
     ''' <summary>
