@@ -36,16 +36,16 @@ Public Class ucWelcome
                 ' Cancel and leave here so the checks below never see a nav link.
                 e.Cancel = True
                 Exit Sub
+            ElseIf e.Url.ToString.IndexOf("googlesyndication.com/pagead/iclk") > -1 Or e.Url.ToString.IndexOf("click.adbrite.com") > -1 Then
+                e.Cancel = True
+                frmMain = Application.OpenForms("frmMain")
+                frmMain.ucContent.tbsContent.SelectedTab = frmMain.ucContent.tbsWeb
+                ' The welcome page's address is passed as the Referer header.
+                frmMain.ucContent.ucWeb.wbbHome.Navigate2(e.Url, , , , "Referer: " & wbbHome.Url.ToString & vbCrLf)
             ElseIf e.Url.ToString.IndexOf("http://www.portal.example/app/") = -1 And e.Url.ToString.IndexOf("http://www.google.com/custom?") = -1 Then
                 e.Cancel = True
                 frmMain.ucContent.tbsContent.SelectedTab = frmMain.ucContent.tbsWeb
                 frmMain.ucContent.ucWeb.wbbHome.Navigate(e.Url.ToString)
-            ElseIf e.Url.ToString.IndexOf("googlesyndication.com/pagead/iclk") > -1 Or e.Url.ToString.IndexOf("click.adbrite.com") > -1 Then
-                e.Cancel = True
-                frmMain = Application.OpenForms("frmMain")
-                ' The welcome page's address is passed as the Referer header.
-                frmMain.ucContent.ucWeb.wbbHome.Navigate2(e.Url, , , , "Referer: " & wbbHome.Url.ToString & vbCrLf)
-                frmMain.ucContent.tbsContent.SelectedTab = frmMain.ucContent.tbsWeb
             End If
         Catch ex As Exception
 
