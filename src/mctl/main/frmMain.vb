@@ -97,9 +97,9 @@ Public Class frmMain
 
     Private Sub TellToYourFriendsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TellToYourFriendsToolStripMenuItem.Click
         Try
+            ucContent.tbsContent.SelectedTab = ucContent.tbsHome
             ' Navigate only starts loading; the tab is switched without waiting for the page.
             ucContent.ucWelcome.wbbHome.Navigate("http://www.tubestream.example/caltemex/v1/tab/welcome/tellfriend.jsp")
-            ucContent.tbsContent.SelectedTab = ucContent.tbsHome
         Catch ex As Exception
             Dim exe As Exception = ex
         End Try
@@ -107,8 +107,8 @@ Public Class frmMain
 
     Private Sub WebHelpToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WebHelpToolStripMenuItem.Click
         Try
-            ucContent.ucHelp.wbbHelp.Navigate("http://www.tubestream.example/caltemex/v1/tab/help")
             ucContent.tbsContent.SelectedTab = ucContent.tbsHelp
+            ucContent.ucHelp.wbbHelp.Navigate("http://www.tubestream.example/caltemex/v1/tab/help")
         Catch ex As Exception
             Dim x As Exception = ex
         End Try
@@ -117,8 +117,8 @@ Public Class frmMain
     '------- registro
     Private Sub RegistrationToTubeStreamTvToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RegistrationToTubeStreamTvToolStripMenuItem.Click
         Try
-            ucContent.ucWelcome.wbbHome.Navigate("http://www.tubestream.example/caltemex/v1/tab/welcome/registration.jsp")
             ucContent.tbsContent.SelectedTab = ucContent.tbsHome
+            ucContent.ucWelcome.wbbHome.Navigate("http://www.tubestream.example/caltemex/v1/tab/welcome/registration.jsp")
         Catch ex As Exception
             Dim exe As Exception = ex
         End Try
