@@ -2,8 +2,6 @@ Imports System.Text
 
 ''' <summary>The TV and radio channel lists and the Web tab, on the browser control's stand-in.</summary>
 Public Class ChannelListTests
-    Const AdClick As String = "http://pagead2.googlesyndication.com/pagead/iclk?sa=l&adurl=http://shop.example/"
-
     <Fact>
     Public Sub MediaLinkOnTvChannelPagePlaysDecodedAddress()
         Using main = OpenMain()
@@ -64,6 +62,22 @@ Public Class ChannelListTests
             Assert.Equal("http://sdata01.channelhost.example/channel/tv/news.jsp", nav.wbbChannel.LocationURL)
             Assert.Equal("", nav.Base64Decode("not base64!"))
             Assert.Equal("", main.ucContent.ucRadii.UcRadioNav1.Base64Decode("not base64!"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AdClickOnTvAndRadioBottomPanelsOpensInWebTab()
+        Using main = OpenMain()
+            Dim content = main.ucContent
+            For Each panel In {(content.ucTV.wbbBottom, "http://www.videoportal.example/app/v1/tab/tv/bottom"),
+                               (content.ucRadii.wbbBottom, "http://www.mediaportal.example/app/v1/tab/radio/bottom.jsp")}
+                content.tbsContent.SelectedTab = content.tbsHome
+                Assert.False(ClickLink(panel.Item1, panel.Item2, "http://www.videoportal.example/news"))
+                Assert.Same(content.tbsHome, content.tbsContent.SelectedTab)
+                Assert.True(ClickLink(panel.Item1, panel.Item2, AdClick))
+                Assert.Same(content.tbsWeb, content.tbsContent.SelectedTab)
+                Assert.Equal(AdClick, content.ucWeb.wbbHome.LocationURL)
+            Next
         End Using
     End Sub
 End Class

@@ -5,7 +5,7 @@ Public Class StartTests
     <Fact>
     Public Sub MainWindowOpensMaximisedWithItsTabs()
         Microsoft.Win32.Registry.SetValue(UserKey, "emailreg", "tester@example.com")
-        Using main As New belralia.ui.mctl.main.frmMain()
+        Using main = NewMain()
             ' Without a window manager (Xvfb) the X server reports any shown window as Normal.
             Assert.Equal(FormWindowState.Maximized, main.WindowState)
             main.Show()

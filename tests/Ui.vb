@@ -11,10 +11,21 @@ Imports belralia.ui.mctl.main
 ''' </summary>
 Module Ui
     Public Const UserKey As String = "HKEY_CURRENT_USER\Software\eldeto\tubestream"
+    Public Const AdClick As String = "http://pagead2.googlesyndication.com/pagead/iclk?sa=l&adurl=http://shop.example/"
+
+    ''' <summary>
+    ''' Mono's engine-less WebBrowser stops navigating in every browser once any one is disposed or
+    ''' finalized, until a new one is made; so the forms that earlier tests left are finalized first.
+    ''' </summary>
+    Function NewMain() As frmMain
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
+        Return New frmMain()
+    End Function
 
     Function OpenMain() As frmMain
         Registry.SetValue(UserKey, "emailreg", "tester@example.com")
-        Dim main As New frmMain()
+        Dim main As frmMain = NewMain()
         main.Show()
         Application.DoEvents()
         Return main
@@ -29,17 +40,18 @@ Module Ui
     ''' <summary>
     ''' Acts on the open form of type T once it shows, from inside the modal loop that shows it.
     ''' </summary>
-    Sub WhenShown(Of T As Form)(ByVal act As Action(Of T))
+    Function WhenShown(Of T As Form)(ByVal act As Action(Of T), Optional ByVal title As String = Nothing) As Timer
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
-                                   Dim form As T = Application.OpenForms.OfType(Of T)().FirstOrDefault()
+                                   Dim form As T = Application.OpenForms.OfType(Of T)().LastOrDefault(Function(f) title Is Nothing OrElse f.Text = title)
                                    If form IsNot Nothing AndAlso form.Visible Then
                                        timer.Dispose()
                                        act(form)
                                    End If
                                End Sub
         timer.Start()
-    End Sub
+        Return timer
+    End Function
 
     ''' <summary>
     ''' A link clicked on a page of Mono's WebBrowser, which has no engine here: the page counts as
