@@ -53,7 +53,6 @@ Public Class AxWindowsMediaPlayer
         End Get
         Set(ByVal value As String)
             mediaUrl = value
-            isPlaying = False
             Invalidate()
         End Set
     End Property
