@@ -65,7 +65,7 @@ Public Class AxWebBrowser
 
     Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
         MyBase.OnPaint(e)
-        TextRenderer.DrawText(e.Graphics, LocationURL, Font, ClientRectangle, ForeColor, TextFormatFlags.WordBreak)
+        TextRenderer.DrawText(e.Graphics, LocationURL, Font, ClientRectangle, ForeColor, TextFormatFlags.WordBreak Or TextFormatFlags.NoPrefix)
     End Sub
 
     Public Sub BeginInit() Implements ISupportInitialize.BeginInit

@@ -82,7 +82,7 @@ Public Class AxWindowsMediaPlayer
     Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
         MyBase.OnPaint(e)
         Dim state As String = If(isPlaying, "playing", "stopped") & If(isFullScreen, ", full screen", "")
-        TextRenderer.DrawText(e.Graphics, mediaUrl & Environment.NewLine & state, Font, ClientRectangle, ForeColor, TextFormatFlags.WordBreak)
+        TextRenderer.DrawText(e.Graphics, mediaUrl & Environment.NewLine & state, Font, ClientRectangle, ForeColor, TextFormatFlags.WordBreak Or TextFormatFlags.NoPrefix)
     End Sub
 
     Public Sub BeginInit() Implements ISupportInitialize.BeginInit
