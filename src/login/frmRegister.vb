@@ -8,7 +8,7 @@ Public Class frmRegister
     Private Sub frmRegister_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If Username.Equals("default") AndAlso e.CloseReason = CloseReason.UserClosing Then
             If MsgBox("You must register before using this software." & ControlChars.NewLine & "Please click RETRY to Register" & ControlChars.NewLine & "CANCEL will EXIT the software" & ControlChars.NewLine & ControlChars.NewLine & "Thank you", MsgBoxStyle.RetryCancel, "Registration") = MsgBoxResult.Cancel Then
-                Application.Exit()
+                End
             Else
                 e.Cancel = True
             End If
