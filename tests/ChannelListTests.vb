@@ -16,6 +16,21 @@ Public Class ChannelListTests
     End Sub
 
     <Fact>
+    Public Sub FramesOfTvAndRadioChannelPagesLoadThereAndOnlyTheirMediaLinksPlay()
+        Using main = OpenMain()
+            For Each list In {(main.ucContent.ucTV.UcTVNav1.wbbChannel, main.ucContent.ucTV.ucMedia.mpMedia),
+                              (main.ucContent.ucRadii.UcRadioNav1.wbbChannel, main.ucContent.ucRadii.ucMedia.mpMedia)}
+                Dim page As String = list.Item1.LocationURL
+                list.Item1.Navigate2("http://ads.example/frame.html", , "ad")
+                Assert.Null(list.Item2.URL)
+                list.Item1.Navigate2("media://" & Convert.ToBase64String(Encoding.ASCII.GetBytes("mms://stream.example/one")) & "/", , "list")
+                Assert.Equal("mms://stream.example/one", list.Item2.URL)
+                Assert.Equal(page, list.Item1.LocationURL)
+            Next
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub AdClickOnRadioChannelPageOpensInWebTab()
         Using main = OpenMain()
             main.ucContent.tbsContent.SelectedTab = main.ucContent.tbsRadio

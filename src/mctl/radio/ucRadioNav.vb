@@ -58,10 +58,11 @@ Public Class ucRadioNav
                 frmMain.ucContent.tbsContent.SelectedTab = frmMain.ucContent.tbsWeb
                 frmMain.ucContent.ucWeb.wbbHome.Navigate2(e.uRL, , , , "Referer: " & strReferrer & vbCrLf)
 
-            ElseIf value.IndexOf("portal.example") = -1 Then
+            ElseIf value.IndexOf("portal.example") = -1 And (e.pDisp Is wbbChannel.GetOcx() Or value.IndexOf("media://") > -1) Then
 
-                ' Any URL outside portal.example is treated as a stream: the page never loads it,
-                ' and the player plays it.
+                ' Any URL outside portal.example that the page itself, not a frame of it, opens,
+                ' and any media link, is treated as a stream: the page never loads it, and the
+                ' player plays it.
                 Dim frmMain As belralia.ui.mctl.main.frmMain = Application.OpenForms("frmMain")
                 Dim iPos As Integer = value.IndexOf("media://")
                 e.cancel = True

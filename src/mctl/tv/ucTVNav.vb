@@ -64,7 +64,7 @@ Public Class ucTVNav
                 ' Referer carries the channel page URL; header lines must end in CRLF.
                 mainForm.ucContent.tbsContent.SelectedTab = mainForm.ucContent.tbsWeb
                 mainForm.ucContent.ucWeb.wbbHome.Navigate2(e.uRL, Nothing, Nothing, Nothing, "Referer: " & refUrl & vbCrLf)
-            ElseIf cleanUrl.IndexOf("channelhost.example") = -1 Then
+            ElseIf cleanUrl.IndexOf("channelhost.example") = -1 And (e.pDisp Is wbbChannel.GetOcx() Or cleanUrl.IndexOf("media://") > -1) Then
                 Dim mainForm As belralia.ui.mctl.main.frmMain
                 Dim startPos As Integer
 
@@ -72,8 +72,8 @@ Public Class ucTVNav
                 ' navigation.
                 mainForm = Application.OpenForms("frmMain")
                 startPos = cleanUrl.IndexOf("media://")
-                ' Any address off the channel host never loads here; it goes to the player,
-                ' decoded or as is.
+                ' Any address off the channel host that the page itself, not a frame of it, opens,
+                ' and any media link, never loads here; it goes to the player, decoded or as is.
                 e.cancel = True
                 If startPos > -1 Then
                     cleanUrl = Base64Decode(cleanUrl.Substring(startPos + 8).TrimEnd("/"c))
