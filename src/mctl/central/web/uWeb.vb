@@ -54,13 +54,13 @@ Public Class uWeb
     ) Handles wbbHome.BeforeNavigate2
 
         ' The box shows the target while loading, and DocumentComplete later sets the final
-        ' address after redirects.
-        tsbUrl.TextBox.Text = e.uRL.ToString
+        ' address after redirects; the page's frames leave it alone.
+        If e.pDisp Is wbbHome.GetOcx() Then tsbUrl.TextBox.Text = e.uRL.ToString
 
     End Sub
 
     Private Sub wbbHome_DocumentComplete(ByVal sender As System.Object, ByVal e As AxSHDocVw.DWebBrowserEvents2_DocumentCompleteEvent) Handles wbbHome.DocumentComplete
-        tsbUrl.TextBox.Text = e.uRL.ToString
+        If e.pDisp Is wbbHome.GetOcx() Then tsbUrl.TextBox.Text = e.uRL.ToString
     End Sub
 
     Private Sub wbbHome_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles wbbHome.Enter
