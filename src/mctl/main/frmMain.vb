@@ -34,6 +34,7 @@ Public Class frmMain
 
             '-----inicio llamas pantalla registro inicial o de bienvenida-----
             frmMyfrmRegister.ShowDialog()
+            frmMyfrmRegister.Dispose()
         End If
     End Sub
 
@@ -67,6 +68,7 @@ Public Class frmMain
                 If frmDFullscreenPreg.DialogResult = Windows.Forms.DialogResult.OK Then
                     ucContent.ucTV.ucMedia.mpMedia.fullScreen = True
                 End If
+                frmDFullscreenPreg.Dispose()
             Else
                 ucContent.ucTV.ucMedia.mpMedia.fullScreen = True
             End If
