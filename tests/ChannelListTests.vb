@@ -19,7 +19,7 @@ Public Class ChannelListTests
     Public Sub FramesOfTvAndRadioChannelPagesLoadThereAndOnlyTheirMediaLinksPlay()
         Using main = OpenMain()
             For Each list In {(main.ucContent.ucTV.UcTVNav1.wbbChannel, main.ucContent.ucTV.ucMedia.mpMedia),
-                              (main.ucContent.ucRadii.UcRadioNav1.wbbChannel, main.ucContent.ucRadii.ucMedia.mpMedia)}
+                              (main.ucContent.ucRadio.UcRadioNav1.wbbChannel, main.ucContent.ucRadio.ucMedia.mpMedia)}
                 Dim page As String = list.Item1.LocationURL
                 list.Item1.Navigate2("http://ads.example/frame.html", , "ad")
                 Assert.Null(list.Item2.URL)
@@ -34,7 +34,7 @@ Public Class ChannelListTests
     Public Sub AdClickOnRadioChannelPageOpensInWebTab()
         Using main = OpenMain()
             main.ucContent.tbsContent.SelectedTab = main.ucContent.tbsRadio
-            Dim channel = main.ucContent.ucRadii.UcRadioNav1.wbbChannel
+            Dim channel = main.ucContent.ucRadio.UcRadioNav1.wbbChannel
             Dim headers As Object = Nothing
             AddHandler main.ucContent.ucWeb.wbbHome.BeforeNavigate2, Sub(s, e) headers = e.headers
             channel.Navigate(AdClick)
@@ -76,7 +76,7 @@ Public Class ChannelListTests
             Assert.Equal("http://stream.example/live.asx", player.URL)
             Assert.Equal("http://sdata01.channelhost.example/channel/tv/news.jsp", nav.wbbChannel.LocationURL)
             Assert.Equal("", nav.Base64Decode("not base64!"))
-            Assert.Equal("", main.ucContent.ucRadii.UcRadioNav1.Base64Decode("not base64!"))
+            Assert.Equal("", main.ucContent.ucRadio.UcRadioNav1.Base64Decode("not base64!"))
         End Using
     End Sub
 
@@ -85,7 +85,7 @@ Public Class ChannelListTests
         Using main = OpenMain()
             Dim content = main.ucContent
             For Each panel In {(content.ucTV.wbbBottom, "http://www.videoportal.example/app/v1/tab/tv/bottom"),
-                               (content.ucRadii.wbbBottom, "http://www.mediaportal.example/app/v1/tab/radio/bottom.jsp")}
+                               (content.ucRadio.wbbBottom, "http://www.mediaportal.example/app/v1/tab/radio/bottom.jsp")}
                 content.tbsContent.SelectedTab = content.tbsHome
                 Assert.False(ClickLink(panel.Item1, panel.Item2, "http://www.videoportal.example/news"))
                 Assert.Same(content.tbsHome, content.tbsContent.SelectedTab)

@@ -32,7 +32,7 @@ Partial Class ucContentNav
     Me.ucTV = New belralia.ui.mctl.tv.ucTV
     Me.tbsVideoSearch = New System.Windows.Forms.TabPage
     Me.tbsRadio = New System.Windows.Forms.TabPage
-    Me.ucRadii = New belralia.ui.mctl.central.radio.ucRadio
+    Me.ucRadio = New belralia.ui.mctl.central.radio.ucRadio
     Me.tbsBook = New System.Windows.Forms.TabPage
     Me.tbsMusicSearch = New System.Windows.Forms.TabPage
     Me.tbsMedialib = New System.Windows.Forms.TabPage
@@ -134,7 +134,7 @@ Partial Class ucContentNav
     '
     'tbsRadio
     '
-    Me.tbsRadio.Controls.Add(Me.ucRadii)
+    Me.tbsRadio.Controls.Add(Me.ucRadio)
     Me.tbsRadio.ImageIndex = 6
     Me.tbsRadio.Location = New System.Drawing.Point(4, 23)
     Me.tbsRadio.Name = "tbsRadio"
@@ -144,13 +144,13 @@ Partial Class ucContentNav
     Me.tbsRadio.Text = "Radio"
     Me.tbsRadio.UseVisualStyleBackColor = True
     '
-    'ucRadii
+    'ucRadio
     '
-    Me.ucRadii.Dock = System.Windows.Forms.DockStyle.Fill
-    Me.ucRadii.Location = New System.Drawing.Point(0, 0)
-    Me.ucRadii.Name = "ucRadii"
-    Me.ucRadii.Size = New System.Drawing.Size(646, 456)
-    Me.ucRadii.TabIndex = 0
+    Me.ucRadio.Dock = System.Windows.Forms.DockStyle.Fill
+    Me.ucRadio.Location = New System.Drawing.Point(0, 0)
+    Me.ucRadio.Name = "ucRadio"
+    Me.ucRadio.Size = New System.Drawing.Size(646, 456)
+    Me.ucRadio.TabIndex = 0
     '
     'tbsBook
     '
@@ -319,7 +319,7 @@ Partial Class ucContentNav
     Friend WithEvents ucTV As belralia.ui.mctl.tv.ucTV
     Friend WithEvents ucHelp As belralia.ui.mctl.central.ucHelp
     Friend WithEvents imgList As System.Windows.Forms.ImageList
-    Friend WithEvents ucRadii As belralia.ui.mctl.central.radio.ucRadio
+    Friend WithEvents ucRadio As belralia.ui.mctl.central.radio.ucRadio
     Friend WithEvents ucBuy As belralia.ui.mctl.central.buy.ucBuy
     Friend WithEvents tbsBlog As System.Windows.Forms.TabPage
     Friend WithEvents ucBlog As belralia.ui.mctl.central.blog.ucBlog

@@ -17,8 +17,8 @@ Public Class ucRadioNav
             Dim frmMain As belralia.ui.mctl.main.frmMain = Application.OpenForms("frmMain")
             Dim strValue As String = e.Url.OriginalString.Replace("media://", "")
             Dim strURL As String = Me.Base64Decode(strValue.TrimEnd("/"))
-            frmMain.ucContent.ucRadii.ucMedia.mpMedia.URL = strURL
-            frmMain.ucContent.ucRadii.ucMedia.mpMedia.Ctlcontrols.play()
+            frmMain.ucContent.ucRadio.ucMedia.mpMedia.URL = strURL
+            frmMain.ucContent.ucRadio.ucMedia.mpMedia.Ctlcontrols.play()
         End If
     End Sub
     ''' <summary>
@@ -69,8 +69,8 @@ Public Class ucRadioNav
                 If iPos > -1 Then
                     value = Me.Base64Decode(value.Substring(iPos + 8).TrimEnd("/"))
                 End If
-                frmMain.ucContent.ucRadii.ucMedia.mpMedia.URL = value
-                frmMain.ucContent.ucRadii.ucMedia.mpMedia.Ctlcontrols.play()
+                frmMain.ucContent.ucRadio.ucMedia.mpMedia.URL = value
+                frmMain.ucContent.ucRadio.ucMedia.mpMedia.Ctlcontrols.play()
 
             End If
         Catch ex As Exception
