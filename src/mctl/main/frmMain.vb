@@ -103,7 +103,6 @@ Public Class frmMain
             ' Navigate only starts loading; the tab is switched without waiting for the page.
             ucContent.ucWelcome.wbbHome.Navigate("http://www.tubestream.example/caltemex/v1/tab/welcome/tellfriend.jsp")
         Catch ex As Exception
-            Dim exe As Exception = ex
         End Try
     End Sub
 
@@ -112,7 +111,6 @@ Public Class frmMain
             ucContent.tbsContent.SelectedTab = ucContent.tbsHelp
             ucContent.ucHelp.wbbHelp.Navigate("http://www.tubestream.example/caltemex/v1/tab/help")
         Catch ex As Exception
-            Dim x As Exception = ex
         End Try
     End Sub
 
@@ -122,7 +120,6 @@ Public Class frmMain
             ucContent.tbsContent.SelectedTab = ucContent.tbsHome
             ucContent.ucWelcome.wbbHome.Navigate("http://www.tubestream.example/caltemex/v1/tab/welcome/registration.jsp")
         Catch ex As Exception
-            Dim exe As Exception = ex
         End Try
     End Sub
 

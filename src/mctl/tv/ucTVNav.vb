@@ -8,9 +8,7 @@ Public Class ucTVNav
 
 
     Private Sub ucTVNav_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
-        Dim tmpUrl As Object = "http://sdata01.channelhost.example/channel/tv/channel.jsp"
-       
-        wbbChannel.Navigate2(tmpUrl)
+        wbbChannel.Navigate2("http://sdata01.channelhost.example/channel/tv/channel.jsp")
 
     End Sub
 
