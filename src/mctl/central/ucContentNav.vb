@@ -52,7 +52,7 @@ Partial Public Class ucContentNav
         End Try
         ' Blog and Web have no Tag, so this becomes Nothing; the next Equals then throws into the
         ' empty Catch.
-        currentTab = CStr(e.TabPage.Tag)
+        currentTab = e.TabPage.Tag
     End Sub
 
     Private Sub tbsContent_TabIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbsContent.TabIndexChanged

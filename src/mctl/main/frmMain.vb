@@ -53,7 +53,7 @@ Public Class frmMain
         ' simply not entered.
         Try
             'compruebo si tengo que preguntar el fullscreen o no
-            Dim pregFull As String = CType(Microsoft.Win32.Registry.GetValue("HKEY_CURRENT_USER\Software\eldeto\tubestream", "diag.fullscreenwarning.show", "true"), String)
+            Dim pregFull As String = Microsoft.Win32.Registry.GetValue("HKEY_CURRENT_USER\Software\eldeto\tubestream", "diag.fullscreenwarning.show", "true")
             ' GetValue returns the "true" default only when the key exists but the value doesn't;
             ' if the whole key is missing it returns Nothing, hence this check.
             If pregFull Is Nothing Then

@@ -37,7 +37,7 @@ Public Class ucRadio
                 e.Cancel = True
                 ' If no form named frmMain is open, the next line throws and the click is
                 ' cancelled with nowhere to go.
-                Dim frm As belralia.ui.mctl.main.frmMain = DirectCast(Application.OpenForms("frmMain"), belralia.ui.mctl.main.frmMain)
+                Dim frm As belralia.ui.mctl.main.frmMain = Application.OpenForms("frmMain")
 
                 frm.ucContent.tbsContent.SelectedTab = frm.ucContent.tbsWeb
                 ' The panel's current page goes along as Referer; each header line must end with
